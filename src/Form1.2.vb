@@ -6,7 +6,7 @@ Partial Public Class Form1
     ''' identity first, then hardware strings, then each tuning value. There is no error handling,
     ''' so an exception in any step leaves all later boxes and drop-downs as they were.
     ''' </summary>
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' The class GUID is the Windows display-adapter device class, and 0000 is the first
         ' adapter under it, so only that adapter is ever read. The "" default keeps the box empty
         ' when the value is missing, and a Nothing result from a missing key also shows as an

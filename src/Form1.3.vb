@@ -283,9 +283,9 @@ Partial Public Class Form1
             Registry.SetValue(c, "AnisoDegree", b, RegistryValueKind.Binary)
         ElseIf ComboBox5.SelectedItem = "16x" Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
-            ' Here 16 has a zero byte after each digit (49, 0, 54, 0). The single-digit choices
-            ' above use one digit code and one zero byte.
-            Dim b() As Byte = {49, 0, 54, 0}
+            ' Here 16 is its two digit codes and one zero byte (49, 54, 0), as AntiAliasSamples
+            ' stores it. The single-digit choices above use one digit code and one zero byte.
+            Dim b() As Byte = {49, 54, 0}
             Registry.SetValue(c, "AnisoDegree", b, RegistryValueKind.Binary)
         End If
 

@@ -38,13 +38,13 @@ Partial Public Class Form1
         TextBox44.Text = My.Computer.Screen.Bounds.Width & " x " & My.Computer.Screen.Bounds.Height
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' Registry.SetValue creates the key if it is missing and stores each string as a REG_SZ
         ' value. Writing under HKEY_LOCAL_MACHINE needs administrator rights, otherwise it throws.
         ' Only subkey 0000 under this class key in ControlSet001 is written. The six writes run in
         ' order, so if one throws, the values before it stay written.
         Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "Catalyst_Version", TextBox1.Text)
-        Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "Device Description", TextBox2.Text)
+        Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\Settings", "Device Description", TextBox2.Text)
         Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DriverVersion", TextBox3.Text)
         Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ReleaseVersion", TextBox4.Text)
         Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "InfSection", TextBox5.Text)
@@ -53,10 +53,11 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Writes 14 items per process: 13 fields and a blank separator. Any code that indexes into the
-    ''' list depends on that stride. Items are appended without clearing, so every visibility change
-    ''' adds another full listing.
+    ''' list depends on that stride. The list is cleared first, so every visibility change shows
+    ''' each running process once.
     ''' </summary>
     Private Sub escherm() Handles ListBox1.VisibleChanged
+        ListBox1.Items.Clear()
         For Each process1 As Process In Process.GetProcesses()
             ListBox1.Items.Add("Name: " & process1.ProcessName)
             ListBox1.Items.Add("ID: " & process1.Id)

@@ -248,7 +248,7 @@ Partial Public Class Form1
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AAF", New Byte(3) {68, 78, 65, 32}, RegistryValueKind.Binary)
         End If
         ' Index 0 stands for value 0 and index 1 for value 3. Values 1 and 2 select nothing.
-        Me.ComboBox2.Items.AddRange(New String() {"Normal", "Edge-detect"})
+        Me.ComboBox2.Items.AddRange(New String() {"Standard", "Edge-detect"})
         Dim serializedAaf As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AAF", Nothing)
         Dim ENaf As New System.Text.ASCIIEncoding
         Dim AaF As String = ENaf.GetString(serializedAaf)
@@ -258,7 +258,7 @@ Partial Public Class Form1
         ' The AAF choice is made here, before that overwrite, so the order of these two sections
         ' matters.
         If TextBox33.Text = 0 Then
-            Me.ComboBox2.SelectedItem = "Normal"
+            Me.ComboBox2.SelectedItem = "Standard"
             Me.ComboBox2.SelectedIndex = 0
         End If
         ' &H3 is compared as the number 3, so the text "3" matches.
