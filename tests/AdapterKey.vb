@@ -33,4 +33,8 @@ Module AdapterKey
     Public Function Umd(ByVal name As String) As Byte()
         Return CType(Registry.GetValue(Key & "\UMD", name, Nothing), Byte())
     End Function
+
+    Public Function UmdText(ByVal name As String) As String
+        Return Text.Encoding.ASCII.GetString(Umd(name)).Replace(ChrW(0), ".")
+    End Function
 End Module
