@@ -2,9 +2,6 @@
 ' adapter's key (instance 0000 under the display-adapter class key in ControlSet001) when it is
 ' installed. Run before the program, this writes that key the way the driver leaves it, and only
 ' when the key is absent, so what the program wrote since stays as it is.
-Imports Microsoft.Win32
-Imports System.Text
-
 Module AdapterDriver
     Const Adapter As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
 

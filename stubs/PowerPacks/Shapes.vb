@@ -1,11 +1,6 @@
 ' Stand-in for Microsoft.VisualBasic.PowerPacks, which can't be had here: Shape, RectangleShape
 ' and ShapeContainer with only the members that Form1.InitializeComponent uses. The container
 ' draws each of its rectangles at its location and size with its dash style.
-Imports System.Collections.Generic
-Imports System.Drawing
-Imports System.Drawing.Drawing2D
-Imports System.Windows.Forms
-
 Namespace Microsoft.VisualBasic.PowerPacks
 
     Public MustInherit Class Shape
