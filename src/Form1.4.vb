@@ -59,23 +59,31 @@ Partial Public Class Form1
     Private Sub escherm() Handles ListBox1.VisibleChanged
         ListBox1.Items.Clear()
         For Each process1 As Process In Process.GetProcesses()
-            ListBox1.Items.Add("Name: " & process1.ProcessName)
-            ListBox1.Items.Add("ID: " & process1.Id)
-            ListBox1.Items.Add("Session ID: " & process1.SessionId)
-            ListBox1.Items.Add("Base Priority: " & process1.BasePriority)
-            ' Dividing by 1048576 (1024 * 1024) converts bytes to MB. "##0" rounds to a whole
-            ' number with no group separator, so Double.Parse reads it back. For example, 3000000
-            ' bytes is about 2.86, which shows as "3 MB".
-            ListBox1.Items.Add("Private Memory Size: " & Double.Parse((process1.PrivateMemorySize64 / 1048576).ToString("##0")) & " MB")
-            ListBox1.Items.Add("Virtual Memory Size: " & Double.Parse((process1.VirtualMemorySize64 / 1048576).ToString("##0")) & " MB")
-            ListBox1.Items.Add("Working Set: " & Double.Parse((process1.WorkingSet64 / 1048576).ToString("##0")) & " MB")
-            ListBox1.Items.Add("Non Paged System Memory Size: " & Double.Parse((process1.NonpagedSystemMemorySize64 / 1048576).ToString("##0")) & " MB")
-            ListBox1.Items.Add("Paged Memory Size: " & Double.Parse((process1.PagedMemorySize64 / 1048576).ToString("##0")) & " MB")
-            ListBox1.Items.Add("Paged System Memory Size: " & Double.Parse((process1.PagedSystemMemorySize64 / 1048576).ToString("##0")) & " MB")
-            ListBox1.Items.Add("Peak Paged Memory Size: " & Double.Parse((process1.PeakPagedMemorySize64 / 1048576).ToString("##0")) & " MB")
-            ListBox1.Items.Add("Peak Virtual Memory Size: " & Double.Parse((process1.PeakVirtualMemorySize64 / 1048576).ToString("##0")) & " MB")
-            ListBox1.Items.Add("Peak Working Set: " & Double.Parse((process1.PeakWorkingSet64 / 1048576).ToString("##0")) & " MB")
-            ListBox1.Items.Add("")
+            Dim first As Integer = ListBox1.Items.Count
+            Try
+                ListBox1.Items.Add("Name: " & process1.ProcessName)
+                ListBox1.Items.Add("ID: " & process1.Id)
+                ListBox1.Items.Add("Session ID: " & process1.SessionId)
+                ListBox1.Items.Add("Base Priority: " & process1.BasePriority)
+                ' Dividing by 1048576 (1024 * 1024) converts bytes to MB. "##0" rounds to a whole
+                ' number with no group separator, so Double.Parse reads it back. For example, 3000000
+                ' bytes is about 2.86, which shows as "3 MB".
+                ListBox1.Items.Add("Private Memory Size: " & Double.Parse((process1.PrivateMemorySize64 / 1048576).ToString("##0")) & " MB")
+                ListBox1.Items.Add("Virtual Memory Size: " & Double.Parse((process1.VirtualMemorySize64 / 1048576).ToString("##0")) & " MB")
+                ListBox1.Items.Add("Working Set: " & Double.Parse((process1.WorkingSet64 / 1048576).ToString("##0")) & " MB")
+                ListBox1.Items.Add("Non Paged System Memory Size: " & Double.Parse((process1.NonpagedSystemMemorySize64 / 1048576).ToString("##0")) & " MB")
+                ListBox1.Items.Add("Paged Memory Size: " & Double.Parse((process1.PagedMemorySize64 / 1048576).ToString("##0")) & " MB")
+                ListBox1.Items.Add("Paged System Memory Size: " & Double.Parse((process1.PagedSystemMemorySize64 / 1048576).ToString("##0")) & " MB")
+                ListBox1.Items.Add("Peak Paged Memory Size: " & Double.Parse((process1.PeakPagedMemorySize64 / 1048576).ToString("##0")) & " MB")
+                ListBox1.Items.Add("Peak Virtual Memory Size: " & Double.Parse((process1.PeakVirtualMemorySize64 / 1048576).ToString("##0")) & " MB")
+                ListBox1.Items.Add("Peak Working Set: " & Double.Parse((process1.PeakWorkingSet64 / 1048576).ToString("##0")) & " MB")
+                ListBox1.Items.Add("")
+            Catch ex As InvalidOperationException
+                ' Under Mono a process that ends while listed throws: leave it out whole, as Windows' snapshot does.
+                Do While ListBox1.Items.Count > first
+                    ListBox1.Items.RemoveAt(first)
+                Loop
+            End Try
         Next
     End Sub
 

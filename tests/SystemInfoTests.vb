@@ -28,19 +28,24 @@ Public Class SystemInfoTests
     End Sub
 
     <Fact>
-    Public Sub ProcessWindowListsEachProcessOnce()
+    Public Sub ProcessWindowListsEachProcessOnceWhileOthersEnd()
         Seed()
-        Using f = Shown()
-            For Each page In {f.TabPage7, f.TabPage1, f.TabPage7, f.TabPage1, f.TabPage7}
-                f.TabControl1.SelectedTab = page
-                Application.DoEvents()
-            Next
+        Using f = Shown(), churn = Process.Start("sh", "-c ""while :; do sleep 0.005; done""")
+            Try
+                For Each page In {f.TabPage7, f.TabPage1, f.TabPage7, f.TabPage1, f.TabPage7, f.TabPage1, f.TabPage7}
+                    f.TabControl1.SelectedTab = page
+                    Application.DoEvents()
+                Next
+            Finally
+                churn.Kill()
+            End Try
             Dim items = f.ListBox1.Items.Cast(Of String)().ToList()
-            Dim own = items.IndexOf("ID: " & Process.GetCurrentProcess().Id)
-            Assert.Equal(1, items.Where(Function(s) s = "ID: " & Process.GetCurrentProcess().Id).Count())
-            Assert.StartsWith("Name: ", items(own - 1))
-            Assert.Equal("", items(own + 12))
             Assert.Equal(0, items.Count Mod 14)
+            Dim ids = Enumerable.Range(0, items.Count \ 14).Select(Function(i) items(i * 14 + 1)).ToList()
+            Assert.All(Enumerable.Range(0, ids.Count), Sub(i) Assert.StartsWith("Name: ", items(i * 14)))
+            Assert.All(Enumerable.Range(0, ids.Count), Sub(i) Assert.Equal("", items(i * 14 + 13)))
+            Assert.Equal(ids.Count, ids.Distinct().Count())
+            Assert.Contains("ID: " & Process.GetCurrentProcess().Id, ids)
         End Using
     End Sub
 End Class
