@@ -187,11 +187,11 @@ Partial Public Class Form1
         Dim EnableUlps As Object
         Dim ASCIIEncoding_EnableUlps As New System.Text.ASCIIEncoding()
         ' Values at the adapter key itself are taken as numbers instead of being decoded as text.
-        ' The Object result is converted to Long on assignment, so the stored value has to be
-        ' numeric, and the box shows it in decimal.
-        Dim EnableUlps_Converted As Long
+        ' A stored number is converted to Long and the box shows it in decimal; the placeholder,
+        ' a byte array, is decoded as ASCII text like the UMD values.
+        Dim EnableUlps_Converted As Object
         EnableUlps = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "EnableUlps", Nothing)
-        EnableUlps_Converted = EnableUlps
+        EnableUlps_Converted = If(TypeOf EnableUlps Is Byte(), ASCIIEncoding_EnableUlps.GetString(EnableUlps), CLng(EnableUlps))
         TextBox25.Text = EnableUlps_Converted
 
         If IsNothing(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MLF", Nothing)) Then
@@ -244,10 +244,10 @@ Partial Public Class Form1
         ASTT_Converted = ASCIIEncoding_ASTT.GetString(ASTT)
         TextBox30.Text = ASTT_Converted
 
-        ' Each comparison converts the box's text to a number, so the text must be numeric at this
-        ' point. The three pairs exclude each other. Any other pair, such as ASE 1 with ASTT 0,
-        ' leaves ComboBox1 as it was.
-        If TextBox29.Text = 0 And TextBox30.Text = 0 Then
+        ' Each comparison converts the box's text to a number; text that is no number, such as the
+        ' placeholder, matches nothing. The three pairs exclude each other. Any other pair, such as
+        ' ASE 1 with ASTT 0, leaves ComboBox1 as it was.
+        If Number(TextBox29.Text) = 0 And Number(TextBox30.Text) = 0 Then
             ComboBox1.SelectedItem = "Multi-sample AA"
             ' SelectedIndex is assigned after SelectedItem, so the index decides the final
             ' selection even if the item text is not in the list. Every drop-down below follows
@@ -255,12 +255,12 @@ Partial Public Class Form1
             ComboBox1.SelectedIndex = 0
         End If
 
-        If TextBox29.Text = 0 And TextBox30.Text = 1 Then
+        If Number(TextBox29.Text) = 0 And Number(TextBox30.Text) = 1 Then
             ComboBox1.SelectedItem = "Adaptive Multi-sample AA"
             ComboBox1.SelectedIndex = 1
         End If
 
-        If TextBox29.Text = 1 And TextBox30.Text = 1 Then
+        If Number(TextBox29.Text) = 1 And Number(TextBox30.Text) = 1 Then
             ComboBox1.SelectedItem = "Super-sample AA"
             ComboBox1.SelectedIndex = 2
         End If
@@ -278,13 +278,13 @@ Partial Public Class Form1
 
         ' TextBox33 is overwritten with the AntiAlias value further down, so ComboBox2 has to be
         ' set from AAF here, before that overwrite.
-        If TextBox33.Text = 0 Then
+        If Number(TextBox33.Text) = 0 Then
             ComboBox2.SelectedItem = "Standard"
             ComboBox2.SelectedIndex = 0
         End If
 
         ' Only 0 and 3 are mapped. Any other AAF value leaves ComboBox2 unchanged.
-        If TextBox33.Text = 3 Then
+        If Number(TextBox33.Text) = 3 Then
             ComboBox2.SelectedItem = "Edge-detect"
             ComboBox2.SelectedIndex = 1
         End If
@@ -303,27 +303,27 @@ Partial Public Class Form1
         ' The index follows the power of two in the sample count. 0 gives index 0, and 2, 4, 8 and
         ' 16 give indices 1 to 4; for example, 16 is 2^4, which gives index 4. Any other count
         ' leaves ComboBox3 unchanged.
-        If TextBox32.Text = 0 Then
+        If Number(TextBox32.Text) = 0 Then
             ComboBox3.SelectedItem = "Standard:2,Edge-detect:12"
             ComboBox3.SelectedIndex = 0
         End If
 
-        If TextBox32.Text = 2 Then
+        If Number(TextBox32.Text) = 2 Then
             ComboBox3.SelectedItem = "Standard:2"
             ComboBox3.SelectedIndex = 1
         End If
 
-        If TextBox32.Text = 4 Then
+        If Number(TextBox32.Text) = 4 Then
             ComboBox3.SelectedItem = "Standard:4,Edge-detect:12"
             ComboBox3.SelectedIndex = 2
         End If
 
-        If TextBox32.Text = 8 Then
+        If Number(TextBox32.Text) = 8 Then
             ComboBox3.SelectedItem = "Standard:8,Edge-detect:24"
             ComboBox3.SelectedIndex = 3
         End If
 
-        If TextBox32.Text = 16 Then
+        If Number(TextBox32.Text) = 16 Then
             ComboBox3.SelectedItem = "Standard:16"
             ComboBox3.SelectedIndex = 4
         End If
@@ -343,12 +343,12 @@ Partial Public Class Form1
 
         ' The index is the stored value minus one, so 1 gives 0 and 2 gives 1. A value of 0 or any
         ' larger value leaves ComboBox4 unchanged.
-        If TextBox33.Text = 1 Then
+        If Number(TextBox33.Text) = 1 Then
             ComboBox4.SelectedItem = "Application Settings"
             ComboBox4.SelectedIndex = 0
         End If
 
-        If TextBox33.Text = 2 Then
+        If Number(TextBox33.Text) = 2 Then
             ComboBox4.SelectedItem = "User Defined"
             ComboBox4.SelectedIndex = 1
         End If
@@ -366,27 +366,27 @@ Partial Public Class Form1
 
         ' This uses the same power-of-two mapping as the sample count. 0 gives index 0, and 8 is
         ' 2^3, which gives index 3. Unlisted degrees leave ComboBox5 unchanged.
-        If TextBox34.Text = 0 Then
+        If Number(TextBox34.Text) = 0 Then
             ComboBox5.SelectedItem = "Application Settings"
             ComboBox5.SelectedIndex = 0
         End If
 
-        If TextBox34.Text = 2 Then
+        If Number(TextBox34.Text) = 2 Then
             ComboBox5.SelectedItem = "2x"
             ComboBox5.SelectedIndex = 1
         End If
 
-        If TextBox34.Text = 4 Then
+        If Number(TextBox34.Text) = 4 Then
             ComboBox5.SelectedItem = "4x"
             ComboBox5.SelectedIndex = 2
         End If
 
-        If TextBox34.Text = 8 Then
+        If Number(TextBox34.Text) = 8 Then
             ComboBox5.SelectedItem = "8x"
             ComboBox5.SelectedIndex = 3
         End If
 
-        If TextBox34.Text = 16 Then
+        If Number(TextBox34.Text) = 16 Then
             ComboBox5.SelectedItem = "16x"
             ComboBox5.SelectedIndex = 4
         End If
@@ -404,27 +404,27 @@ Partial Public Class Form1
 
         ' Here the index equals the stored mode, from 0 to 4. Any larger mode leaves ComboBox6
         ' unchanged.
-        If TextBox35.Text = 0 Then
+        If Number(TextBox35.Text) = 0 Then
             ComboBox6.SelectedItem = "Off"
             ComboBox6.SelectedIndex = 0
         End If
 
-        If TextBox35.Text = 1 Then
+        If Number(TextBox35.Text) = 1 Then
             ComboBox6.SelectedItem = "AFR"
             ComboBox6.SelectedIndex = 1
         End If
 
-        If TextBox35.Text = 2 Then
+        If Number(TextBox35.Text) = 2 Then
             ComboBox6.SelectedItem = "Scissors"
             ComboBox6.SelectedIndex = 2
         End If
 
-        If TextBox35.Text = 3 Then
+        If Number(TextBox35.Text) = 3 Then
             ComboBox6.SelectedItem = "Checker board"
             ComboBox6.SelectedIndex = 3
         End If
 
-        If TextBox35.Text = 4 Then
+        If Number(TextBox35.Text) = 4 Then
             ComboBox6.SelectedItem = "Super AA"
             ComboBox6.SelectedIndex = 4
         End If
@@ -438,9 +438,9 @@ Partial Public Class Form1
 
         Dim DisableOGL10BitPixelFormats As Object
         Dim ASCIIEncoding_DisableOGL10BitPixelFormats As New System.Text.ASCIIEncoding()
-        Dim DisableOGL10BitPixelFormats_Converted As Long
+        Dim DisableOGL10BitPixelFormats_Converted As Object
         DisableOGL10BitPixelFormats = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableOGL10BitPixelFormats", Nothing)
-        DisableOGL10BitPixelFormats_Converted = DisableOGL10BitPixelFormats
+        DisableOGL10BitPixelFormats_Converted = If(TypeOf DisableOGL10BitPixelFormats Is Byte(), ASCIIEncoding_DisableOGL10BitPixelFormats.GetString(DisableOGL10BitPixelFormats), CLng(DisableOGL10BitPixelFormats))
         TextBox36.Text = DisableOGL10BitPixelFormats_Converted
 
 
@@ -465,9 +465,9 @@ Partial Public Class Form1
 
         Dim MTEnable As Object
         Dim ASCIIEncoding_MTEnable As New System.Text.ASCIIEncoding()
-        Dim MTEnable_Converted As Long
+        Dim MTEnable_Converted As Object
         MTEnable = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTEnable", Nothing)
-        MTEnable_Converted = MTEnable
+        MTEnable_Converted = If(TypeOf MTEnable Is Byte(), ASCIIEncoding_MTEnable.GetString(MTEnable), CLng(MTEnable))
         TextBox38.Text = MTEnable_Converted
 
         If IsNothing(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMinWorkerThreads", Nothing)) Then
@@ -476,9 +476,9 @@ Partial Public Class Form1
 
         Dim MTMinWorkerThreads As Object
         Dim ASCIIEncoding_MTMinWorkerThreads As New System.Text.ASCIIEncoding()
-        Dim MTMinWorkerThreads_Converted As Long
+        Dim MTMinWorkerThreads_Converted As Object
         MTMinWorkerThreads = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMinWorkerThreads", Nothing)
-        MTMinWorkerThreads_Converted = MTMinWorkerThreads
+        MTMinWorkerThreads_Converted = If(TypeOf MTMinWorkerThreads Is Byte(), ASCIIEncoding_MTMinWorkerThreads.GetString(MTMinWorkerThreads), CLng(MTMinWorkerThreads))
         TextBox39.Text = MTMinWorkerThreads_Converted
 
         If IsNothing(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMaxWorkerThreads", Nothing)) Then
@@ -487,9 +487,9 @@ Partial Public Class Form1
 
         Dim MTMaxWorkerThreads As Object
         Dim ASCIIEncoding_MTMaxWorkerThreads As New System.Text.ASCIIEncoding()
-        Dim MTMaxWorkerThreads_Converted As Long
+        Dim MTMaxWorkerThreads_Converted As Object
         MTMaxWorkerThreads = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMaxWorkerThreads", Nothing)
-        MTMaxWorkerThreads_Converted = MTMaxWorkerThreads
+        MTMaxWorkerThreads_Converted = If(TypeOf MTMaxWorkerThreads Is Byte(), ASCIIEncoding_MTMaxWorkerThreads.GetString(MTMaxWorkerThreads), CLng(MTMaxWorkerThreads))
         TextBox40.Text = MTMaxWorkerThreads_Converted
 
         If IsNothing(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLConvertTextures32To16", Nothing)) Then
@@ -498,9 +498,9 @@ Partial Public Class Form1
 
         Dim OGLConvertTextures32To16 As Object
         Dim ASCIIEncoding_OGLConvertTextures32To16 As New System.Text.ASCIIEncoding()
-        Dim OGLConvertTextures32To16_Converted As Long
+        Dim OGLConvertTextures32To16_Converted As Object
         OGLConvertTextures32To16 = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLConvertTextures32To16", Nothing)
-        OGLConvertTextures32To16_Converted = OGLConvertTextures32To16
+        OGLConvertTextures32To16_Converted = If(TypeOf OGLConvertTextures32To16 Is Byte(), ASCIIEncoding_OGLConvertTextures32To16.GetString(OGLConvertTextures32To16), CLng(OGLConvertTextures32To16))
         TextBox41.Text = OGLConvertTextures32To16_Converted
 
         If IsNothing(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableForceUvdToSclk", Nothing)) Then
@@ -509,9 +509,9 @@ Partial Public Class Form1
 
         Dim DisableForceUvdToSclk As Object
         Dim ASCIIEncoding_DisableForceUvdToSclk As New System.Text.ASCIIEncoding()
-        Dim DisableForceUvdToSclk_Converted As Long
+        Dim DisableForceUvdToSclk_Converted As Object
         DisableForceUvdToSclk = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableForceUvdToSclk", Nothing)
-        DisableForceUvdToSclk_Converted = DisableForceUvdToSclk
+        DisableForceUvdToSclk_Converted = If(TypeOf DisableForceUvdToSclk Is Byte(), ASCIIEncoding_DisableForceUvdToSclk.GetString(DisableForceUvdToSclk), CLng(DisableForceUvdToSclk))
         TextBox45.Text = DisableForceUvdToSclk_Converted
 
         If IsNothing(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEx1LaneUVD", Nothing)) Then
@@ -520,9 +520,9 @@ Partial Public Class Form1
 
         Dim DisablePCIEx1LaneUVD As Object
         Dim ASCIIEncoding_DisablePCIEx1LaneUVD As New System.Text.ASCIIEncoding()
-        Dim DisablePCIEx1LaneUVD_Converted As Long
+        Dim DisablePCIEx1LaneUVD_Converted As Object
         DisablePCIEx1LaneUVD = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEx1LaneUVD", Nothing)
-        DisablePCIEx1LaneUVD_Converted = DisablePCIEx1LaneUVD
+        DisablePCIEx1LaneUVD_Converted = If(TypeOf DisablePCIEx1LaneUVD Is Byte(), ASCIIEncoding_DisablePCIEx1LaneUVD.GetString(DisablePCIEx1LaneUVD), CLng(DisablePCIEx1LaneUVD))
         TextBox46.Text = DisablePCIEx1LaneUVD_Converted
 
         ' The number is shown as stored, in the milliseconds its name refers to, without
@@ -533,9 +533,9 @@ Partial Public Class Form1
 
         Dim PP_ULPSDelayIntervalInMilliSeconds As Object
         Dim ASCIIEncoding_PP_ULPSDelayIntervalInMilliSeconds As New System.Text.ASCIIEncoding()
-        Dim PP_ULPSDelayIntervalInMilliSeconds_Converted As Long
+        Dim PP_ULPSDelayIntervalInMilliSeconds_Converted As Object
         PP_ULPSDelayIntervalInMilliSeconds = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_ULPSDelayIntervalInMilliSeconds", Nothing)
-        PP_ULPSDelayIntervalInMilliSeconds_Converted = PP_ULPSDelayIntervalInMilliSeconds
+        PP_ULPSDelayIntervalInMilliSeconds_Converted = If(TypeOf PP_ULPSDelayIntervalInMilliSeconds Is Byte(), ASCIIEncoding_PP_ULPSDelayIntervalInMilliSeconds.GetString(PP_ULPSDelayIntervalInMilliSeconds), CLng(PP_ULPSDelayIntervalInMilliSeconds))
         TextBox47.Text = PP_ULPSDelayIntervalInMilliSeconds_Converted
 
         If IsNothing(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "AnisotropyOptimise", Nothing)) Then
@@ -544,9 +544,9 @@ Partial Public Class Form1
 
         Dim AnisotropyOptimise As Object
         Dim ASCIIEncoding_AnisotropyOptimise As New System.Text.ASCIIEncoding()
-        Dim AnisotropyOptimise_Converted As Long
+        Dim AnisotropyOptimise_Converted As Object
         AnisotropyOptimise = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "AnisotropyOptimise", Nothing)
-        AnisotropyOptimise_Converted = AnisotropyOptimise
+        AnisotropyOptimise_Converted = If(TypeOf AnisotropyOptimise Is Byte(), ASCIIEncoding_AnisotropyOptimise.GetString(AnisotropyOptimise), CLng(AnisotropyOptimise))
         TextBox48.Text = AnisotropyOptimise_Converted
 
         If IsNothing(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "TrilinearOptimise", Nothing)) Then
@@ -555,9 +555,9 @@ Partial Public Class Form1
 
         Dim TrilinearOptimise As Object
         Dim ASCIIEncoding_TrilinearOptimise As New System.Text.ASCIIEncoding()
-        Dim TrilinearOptimise_Converted As Long
+        Dim TrilinearOptimise_Converted As Object
         TrilinearOptimise = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "TrilinearOptimise", Nothing)
-        TrilinearOptimise_Converted = TrilinearOptimise
+        TrilinearOptimise_Converted = If(TypeOf TrilinearOptimise Is Byte(), ASCIIEncoding_TrilinearOptimise.GetString(TrilinearOptimise), CLng(TrilinearOptimise))
         TextBox49.Text = TrilinearOptimise_Converted
 
         If IsNothing(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ForceDirtyAll", Nothing)) Then
@@ -566,9 +566,9 @@ Partial Public Class Form1
 
         Dim ForceDirtyAll As Object
         Dim ASCIIEncoding_ForceDirtyAll As New System.Text.ASCIIEncoding()
-        Dim ForceDirtyAll_Converted As Long
+        Dim ForceDirtyAll_Converted As Object
         ForceDirtyAll = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ForceDirtyAll", Nothing)
-        ForceDirtyAll_Converted = ForceDirtyAll
+        ForceDirtyAll_Converted = If(TypeOf ForceDirtyAll Is Byte(), ASCIIEncoding_ForceDirtyAll.GetString(ForceDirtyAll), CLng(ForceDirtyAll))
         TextBox50.Text = ForceDirtyAll_Converted
 
         If IsNothing(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ClipOptimizations", Nothing)) Then
@@ -577,9 +577,9 @@ Partial Public Class Form1
 
         Dim ClipOptimizations As Object
         Dim ASCIIEncoding_ClipOptimizations As New System.Text.ASCIIEncoding()
-        Dim ClipOptimizations_Converted As Long
+        Dim ClipOptimizations_Converted As Object
         ClipOptimizations = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ClipOptimizations", Nothing)
-        ClipOptimizations_Converted = ClipOptimizations
+        ClipOptimizations_Converted = If(TypeOf ClipOptimizations Is Byte(), ASCIIEncoding_ClipOptimizations.GetString(ClipOptimizations), CLng(ClipOptimizations))
         TextBox51.Text = ClipOptimizations_Converted
 
     End Sub

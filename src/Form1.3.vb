@@ -11,10 +11,10 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button11.Click, Button9.Click, Button7.Click, Button4.Click, Button1.Click, Button13.Click
         ' The Text property is compared with a number, so Visual Basic converts the text to a
-        ' number first. That means " 2" or "2.0" match 2. Empty or non-numeric text throws
-        ' InvalidCastException here, and no later setting in this handler is applied. The same
-        ' holds for every numeric comparison below.
-        If TextBox13.Text = 2 Then
+        ' number first. That means " 2" or "2.0" match 2. Empty or non-numeric text matches no
+        ' branch and writes nothing, and the later settings are still applied. The same holds
+        ' for every numeric comparison below.
+        If Number(TextBox13.Text) = 2 Then
             ' ControlSet001 is named directly rather than CurrentControlSet. 0000 is the first
             ' adapter subkey under the display adapter class GUID. Registry.SetValue creates the
             ' UMD key if it does not exist yet.
@@ -24,53 +24,53 @@ Partial Public Class Form1
             ' entry holds "2" in four bytes.
             Dim b() As Byte = {50, 0, 0, 0}
             Registry.SetValue(c, "CatalystAI", b, RegistryValueKind.Binary)
-        ElseIf TextBox13.Text = 1 Then
+        ElseIf Number(TextBox13.Text) = 1 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {49, 0, 0, 0}
             Registry.SetValue(c, "CatalystAI", b, RegistryValueKind.Binary)
-        ElseIf TextBox13.Text = 0 Then
+        ElseIf Number(TextBox13.Text) = 0 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {48, 0, 0, 0}
             Registry.SetValue(c, "CatalystAI", b, RegistryValueKind.Binary)
         End If
-        ' Boxes with two branches act only on 0 or 1. Any other number writes nothing. Text that
-        ' is not a number still throws, as described above.
-        If TextBox8.Text = 1 Then
+        ' Boxes with two branches act only on 0 or 1. Any other number writes nothing, and so
+        ' does text that is not a number, as described above.
+        If Number(TextBox8.Text) = 1 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {49, 0, 0, 0}
             Registry.SetValue(c, "EnableTripleBuffering", b, RegistryValueKind.Binary)
-        ElseIf TextBox8.Text = 0 Then
+        ElseIf Number(TextBox8.Text) = 0 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {48, 0, 0, 0}
             Registry.SetValue(c, "EnableTripleBuffering", b, RegistryValueKind.Binary)
         End If
-        If TextBox9.Text = 1 Then
+        If Number(TextBox9.Text) = 1 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {49, 0, 0, 0}
             Registry.SetValue(c, "ExportCompressedTex", b, RegistryValueKind.Binary)
-        ElseIf TextBox9.Text = 0 Then
+        ElseIf Number(TextBox9.Text) = 0 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {48, 0, 0, 0}
             Registry.SetValue(c, "ExportCompressedTex", b, RegistryValueKind.Binary)
         End If
         ' The accepted depths are 0, 16, 24 and 32. Any other number, such as 8, leaves
         ' ForceZBufferDepth unchanged.
-        If TextBox14.Text = 0 Then
+        If Number(TextBox14.Text) = 0 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {48, 0, 0, 0}
             Registry.SetValue(c, "ForceZBufferDepth", b, RegistryValueKind.Binary)
-        ElseIf TextBox14.Text = 16 Then
+        ElseIf Number(TextBox14.Text) = 16 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             ' Two digit codes plus three zero bytes make five bytes, one more than the
             ' single-digit values. For example, 49 and 54 are "1" and "6", so 16 is stored as 49,
             ' 54, 0, 0, 0.
             Dim b() As Byte = {49, 54, 0, 0, 0}
             Registry.SetValue(c, "ForceZBufferDepth", b, RegistryValueKind.Binary)
-        ElseIf TextBox14.Text = 24 Then
+        ElseIf Number(TextBox14.Text) = 24 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {50, 52, 0, 0, 0}
             Registry.SetValue(c, "ForceZBufferDepth", b, RegistryValueKind.Binary)
-        ElseIf TextBox14.Text = 32 Then
+        ElseIf Number(TextBox14.Text) = 32 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {51, 50, 0, 0, 0}
             Registry.SetValue(c, "ForceZBufferDepth", b, RegistryValueKind.Binary)
@@ -89,92 +89,92 @@ Partial Public Class Form1
             Dim b() As Byte = {48, 32, 49, 54, 32, 50, 52, 32, 51, 50, 0}
             Registry.SetValue(c, "ForceZBufferDepth_SET", b, RegistryValueKind.Binary)
         End If
-        If TextBox11.Text = 1 Then
+        If Number(TextBox11.Text) = 1 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {49, 0, 0, 0}
             Registry.SetValue(c, "GI", b, RegistryValueKind.Binary)
-        ElseIf TextBox11.Text = 0 Then
+        ElseIf Number(TextBox11.Text) = 0 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {48, 0, 0, 0}
             Registry.SetValue(c, "GI", b, RegistryValueKind.Binary)
         End If
-        If TextBox12.Text = 1 Then
+        If Number(TextBox12.Text) = 1 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             ' This and the other two-byte values hold a single digit code followed by one zero
             ' byte. The settings above use four bytes for a single digit.
             Dim b() As Byte = {49, 0}
             Registry.SetValue(c, "HighQualityAF", b, RegistryValueKind.Binary)
-        ElseIf TextBox12.Text = 0 Then
+        ElseIf Number(TextBox12.Text) = 0 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {48, 0}
             Registry.SetValue(c, "HighQualityAF", b, RegistryValueKind.Binary)
         End If
-        If TextBox7.Text = 3 Then
+        If Number(TextBox7.Text) = 3 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {51, 0, 0, 0}
             Registry.SetValue(c, "TextureLod", b, RegistryValueKind.Binary)
-        ElseIf TextBox7.Text = 2 Then
+        ElseIf Number(TextBox7.Text) = 2 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {50, 0, 0, 0}
             Registry.SetValue(c, "TextureLod", b, RegistryValueKind.Binary)
-        ElseIf TextBox7.Text = 1 Then
+        ElseIf Number(TextBox7.Text) = 1 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {49, 0, 0, 0}
             Registry.SetValue(c, "TextureLod", b, RegistryValueKind.Binary)
-        ElseIf TextBox7.Text = 0 Then
+        ElseIf Number(TextBox7.Text) = 0 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {48, 0, 0, 0}
             Registry.SetValue(c, "TextureLod", b, RegistryValueKind.Binary)
         End If
-        If TextBox10.Text = 1 Then
+        If Number(TextBox10.Text) = 1 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {49, 0, 0, 0}
             Registry.SetValue(c, "TextureOpt", b, RegistryValueKind.Binary)
-        ElseIf TextBox10.Text = 0 Then
+        ElseIf Number(TextBox10.Text) = 0 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {48, 0, 0, 0}
             Registry.SetValue(c, "TextureOpt", b, RegistryValueKind.Binary)
         End If
         ' All 0/1 DWord switches below follow the same pattern: 1 and 0 are written as those
         ' integers, and other numbers write nothing.
-        If TextBox25.Text = 1 Then
+        If Number(TextBox25.Text) = 1 Then
             ' DWord settings go to the adapter key itself, not the UMD subkey. They are stored as
             ' plain integers rather than digit codes, so 1 is written as the number 1.
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 1
             Registry.SetValue(c, "EnableUlps", d, RegistryValueKind.DWord)
-        ElseIf TextBox25.Text = 0 Then
+        ElseIf Number(TextBox25.Text) = 0 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 0
             Registry.SetValue(c, "EnableUlps", d, RegistryValueKind.DWord)
         End If
-        If TextBox26.Text = 1 Then
+        If Number(TextBox26.Text) = 1 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {49, 0}
             Registry.SetValue(c, "MLF", b, RegistryValueKind.Binary)
-        ElseIf TextBox26.Text = 0 Then
+        ElseIf Number(TextBox26.Text) = 0 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {48, 0}
             Registry.SetValue(c, "MLF", b, RegistryValueKind.Binary)
         End If
-        If TextBox27.Text = 2 Then
+        If Number(TextBox27.Text) = 2 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {50, 0}
             Registry.SetValue(c, "TFQ", b, RegistryValueKind.Binary)
-        ElseIf TextBox27.Text = 1 Then
+        ElseIf Number(TextBox27.Text) = 1 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {49, 0}
             Registry.SetValue(c, "TFQ", b, RegistryValueKind.Binary)
-        ElseIf TextBox27.Text = 0 Then
+        ElseIf Number(TextBox27.Text) = 0 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {48, 0}
             Registry.SetValue(c, "TFQ", b, RegistryValueKind.Binary)
         End If
-        If TextBox28.Text = 1 Then
+        If Number(TextBox28.Text) = 1 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {49, 0}
             Registry.SetValue(c, "SurfaceFormatReplacements", b, RegistryValueKind.Binary)
-        ElseIf TextBox28.Text = 0 Then
+        ElseIf Number(TextBox28.Text) = 0 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {48, 0}
             Registry.SetValue(c, "SurfaceFormatReplacements", b, RegistryValueKind.Binary)
@@ -313,176 +313,185 @@ Partial Public Class Form1
             Registry.SetValue(c, "MVPUMode", b, RegistryValueKind.Binary)
         End If
 
-        If TextBox36.Text = 1 Then
+        If Number(TextBox36.Text) = 1 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 1
             Registry.SetValue(c, "DisableOGL10BitPixelFormats", d, RegistryValueKind.DWord)
-        ElseIf TextBox36.Text = 0 Then
+        ElseIf Number(TextBox36.Text) = 0 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 0
             Registry.SetValue(c, "DisableOGL10BitPixelFormats", d, RegistryValueKind.DWord)
         End If
-        If TextBox37.Text = 1 Then
+        If Number(TextBox37.Text) = 1 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {49, 0}
             Registry.SetValue(c, "EQAA", b, RegistryValueKind.Binary)
-        ElseIf TextBox37.Text = 0 Then
+        ElseIf Number(TextBox37.Text) = 0 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD"
             Dim b() As Byte = {48, 0}
             Registry.SetValue(c, "EQAA", b, RegistryValueKind.Binary)
         End If
         ' Only 0, 1, 2, 3, 4, 6, 8 and 12 are recognised. Any other number, such as 5 or 16,
         ' leaves MTMinWorkerThreads unchanged. The value is written as the number itself.
-        If TextBox39.Text = 12 Then
+        If Number(TextBox39.Text) = 12 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 12
             Registry.SetValue(c, "MTMinWorkerThreads", d, RegistryValueKind.DWord)
-        ElseIf TextBox39.Text = 8 Then
+        ElseIf Number(TextBox39.Text) = 8 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 8
             Registry.SetValue(c, "MTMinWorkerThreads", d, RegistryValueKind.DWord)
-        ElseIf TextBox39.Text = 6 Then
+        ElseIf Number(TextBox39.Text) = 6 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 6
             Registry.SetValue(c, "MTMinWorkerThreads", d, RegistryValueKind.DWord)
-        ElseIf TextBox39.Text = 4 Then
+        ElseIf Number(TextBox39.Text) = 4 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 4
             Registry.SetValue(c, "MTMinWorkerThreads", d, RegistryValueKind.DWord)
-        ElseIf TextBox39.Text = 3 Then
+        ElseIf Number(TextBox39.Text) = 3 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 3
             Registry.SetValue(c, "MTMinWorkerThreads", d, RegistryValueKind.DWord)
-        ElseIf TextBox39.Text = 2 Then
+        ElseIf Number(TextBox39.Text) = 2 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 2
             Registry.SetValue(c, "MTMinWorkerThreads", d, RegistryValueKind.DWord)
-        ElseIf TextBox39.Text = 1 Then
+        ElseIf Number(TextBox39.Text) = 1 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 1
             Registry.SetValue(c, "MTMinWorkerThreads", d, RegistryValueKind.DWord)
-        ElseIf TextBox39.Text = 0 Then
+        ElseIf Number(TextBox39.Text) = 0 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 0
             Registry.SetValue(c, "MTMinWorkerThreads", d, RegistryValueKind.DWord)
         End If
         ' This is written separately from the minimum above and accepts the same values: 0, 1, 2,
         ' 3, 4, 6, 8 and 12. Any other number leaves MTMaxWorkerThreads unchanged.
-        If TextBox40.Text = 12 Then
+        If Number(TextBox40.Text) = 12 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 12
             Registry.SetValue(c, "MTMaxWorkerThreads", d, RegistryValueKind.DWord)
-        ElseIf TextBox40.Text = 8 Then
+        ElseIf Number(TextBox40.Text) = 8 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 8
             Registry.SetValue(c, "MTMaxWorkerThreads", d, RegistryValueKind.DWord)
-        ElseIf TextBox40.Text = 6 Then
+        ElseIf Number(TextBox40.Text) = 6 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 6
             Registry.SetValue(c, "MTMaxWorkerThreads", d, RegistryValueKind.DWord)
-        ElseIf TextBox40.Text = 4 Then
+        ElseIf Number(TextBox40.Text) = 4 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 4
             Registry.SetValue(c, "MTMaxWorkerThreads", d, RegistryValueKind.DWord)
-        ElseIf TextBox40.Text = 3 Then
+        ElseIf Number(TextBox40.Text) = 3 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 3
             Registry.SetValue(c, "MTMaxWorkerThreads", d, RegistryValueKind.DWord)
-        ElseIf TextBox40.Text = 2 Then
+        ElseIf Number(TextBox40.Text) = 2 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 2
             Registry.SetValue(c, "MTMaxWorkerThreads", d, RegistryValueKind.DWord)
-        ElseIf TextBox40.Text = 1 Then
+        ElseIf Number(TextBox40.Text) = 1 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 1
             Registry.SetValue(c, "MTMaxWorkerThreads", d, RegistryValueKind.DWord)
-        ElseIf TextBox40.Text = 0 Then
+        ElseIf Number(TextBox40.Text) = 0 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 0
             Registry.SetValue(c, "MTMaxWorkerThreads", d, RegistryValueKind.DWord)
         End If
-        If TextBox41.Text = 1 Then
+        If Number(TextBox41.Text) = 1 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 1
             Registry.SetValue(c, "OGLConvertTextures32To16", d, RegistryValueKind.DWord)
-        ElseIf TextBox41.Text = 0 Then
+        ElseIf Number(TextBox41.Text) = 0 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 0
             Registry.SetValue(c, "OGLConvertTextures32To16", d, RegistryValueKind.DWord)
         End If
-        If TextBox45.Text = 1 Then
+        If Number(TextBox45.Text) = 1 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 1
             Registry.SetValue(c, "DisableForceUvdToSclk", d, RegistryValueKind.DWord)
-        ElseIf TextBox45.Text = 0 Then
+        ElseIf Number(TextBox45.Text) = 0 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 0
             Registry.SetValue(c, "DisableForceUvdToSclk", d, RegistryValueKind.DWord)
         End If
-        If TextBox46.Text = 1 Then
+        If Number(TextBox46.Text) = 1 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 1
             Registry.SetValue(c, "DisablePCIEx1LaneUVD", d, RegistryValueKind.DWord)
-        ElseIf TextBox46.Text = 0 Then
+        ElseIf Number(TextBox46.Text) = 0 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 0
             Registry.SetValue(c, "DisablePCIEx1LaneUVD", d, RegistryValueKind.DWord)
         End If
         ' The interval is in milliseconds, so the choices run from 10000 (10 seconds) to 40000 (40
         ' seconds) in steps of 10000. Any other number, including 0, writes nothing.
-        If TextBox47.Text = 40000 Then
+        If Number(TextBox47.Text) = 40000 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 40000
             Registry.SetValue(c, "PP_ULPSDelayIntervalInMilliSeconds", d, RegistryValueKind.DWord)
-        ElseIf TextBox47.Text = 30000 Then
+        ElseIf Number(TextBox47.Text) = 30000 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 30000
             Registry.SetValue(c, "PP_ULPSDelayIntervalInMilliSeconds", d, RegistryValueKind.DWord)
-        ElseIf TextBox47.Text = 20000 Then
+        ElseIf Number(TextBox47.Text) = 20000 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 20000
             Registry.SetValue(c, "PP_ULPSDelayIntervalInMilliSeconds", d, RegistryValueKind.DWord)
-        ElseIf TextBox47.Text = 10000 Then
+        ElseIf Number(TextBox47.Text) = 10000 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 10000
             Registry.SetValue(c, "PP_ULPSDelayIntervalInMilliSeconds", d, RegistryValueKind.DWord)
         End If
-        If TextBox48.Text = 1 Then
+        If Number(TextBox48.Text) = 1 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 1
             Registry.SetValue(c, "AnisotropyOptimise", d, RegistryValueKind.DWord)
-        ElseIf TextBox48.Text = 0 Then
+        ElseIf Number(TextBox48.Text) = 0 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 0
             Registry.SetValue(c, "AnisotropyOptimise", d, RegistryValueKind.DWord)
         End If
-        If TextBox49.Text = 1 Then
+        If Number(TextBox49.Text) = 1 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 1
             Registry.SetValue(c, "TrilinearOptimise", d, RegistryValueKind.DWord)
-        ElseIf TextBox49.Text = 0 Then
+        ElseIf Number(TextBox49.Text) = 0 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 0
             Registry.SetValue(c, "TrilinearOptimise", d, RegistryValueKind.DWord)
         End If
-        If TextBox50.Text = 1 Then
+        If Number(TextBox50.Text) = 1 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 1
             Registry.SetValue(c, "ForceDirtyAll", d, RegistryValueKind.DWord)
-        ElseIf TextBox50.Text = 0 Then
+        ElseIf Number(TextBox50.Text) = 0 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 0
             Registry.SetValue(c, "ForceDirtyAll", d, RegistryValueKind.DWord)
         End If
-        If TextBox51.Text = 1 Then
+        If Number(TextBox51.Text) = 1 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 1
             Registry.SetValue(c, "ClipOptimizations", d, RegistryValueKind.DWord)
-        ElseIf TextBox51.Text = 0 Then
+        ElseIf Number(TextBox51.Text) = 0 Then
             Dim c As String = "HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000"
             Dim d As Integer = 0
             Registry.SetValue(c, "ClipOptimizations", d, RegistryValueKind.DWord)
         End If
     End Sub
+
+    ''' <summary>
+    ''' A box's text as a number, for the comparisons here and in the reads. Empty or non-numeric
+    ''' text, such as the placeholder, gives NaN, which equals no number, so it matches no branch.
+    ''' </summary>
+    Private Function Number(ByVal text As String) As Double
+        If IsNumeric(text) Then Return text
+        Return Double.NaN
+    End Function
 
 End Class

@@ -175,9 +175,9 @@ Partial Public Class Form1
         End If
         Dim serializedEUp As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "EnableUlps", Nothing)
         Dim ENUp As New System.Text.ASCIIEncoding
-        ' Read as a number, not decoded as text. A REG_DWORD comes back as a signed Integer and
-        ' widens to Long, so &H1F shows as 31 and &HFFFFFFFF shows as -1.
-        Dim UpE As Long = serializedEUp
+        ' Read as a number. A REG_DWORD comes back as a signed Integer and widens to Long, so &H1F
+        ' shows as 31 and &HFFFFFFFF shows as -1. The placeholder is decoded as text, as in UMD.
+        Dim UpE As Object = If(TypeOf serializedEUp Is Byte(), ENUp.GetString(serializedEUp), CLng(serializedEUp))
         Me.TextBox25.Text = UpE
 
         '(Category)3D
@@ -224,19 +224,20 @@ Partial Public Class Form1
         Me.TextBox30.Text = ASTT
         ' The choice comes from the ASE and ASTT pair: 0/0 selects index 0, 0/1 index 1, and 1/1
         ' index 2. Any other pair, such as 1/0, leaves no item selected. Each text is converted to
-        ' a number before comparing, so "0" and "00" both match 0.
-        If TextBox29.Text = 0 And TextBox30.Text = 0 Then
+        ' a number before comparing, so "0" and "00" both match 0; text that is no number, such as
+        ' the placeholder, matches nothing.
+        If Number(TextBox29.Text) = 0 And Number(TextBox30.Text) = 0 Then
             Me.ComboBox1.SelectedItem = "Multi-sample AA"
             ' SelectedIndex is set last and points at the same entry as SelectedItem. The item
             ' text and the index must stay in step with the AddRange order.
             Me.ComboBox1.SelectedIndex = 0
         End If
-        If TextBox29.Text = 0 And TextBox30.Text = 1 Then
+        If Number(TextBox29.Text) = 0 And Number(TextBox30.Text) = 1 Then
 
             Me.ComboBox1.SelectedItem = "Adaptive Multi-sample AA"
             Me.ComboBox1.SelectedIndex = 1
         End If
-        If TextBox29.Text = 1 And TextBox30.Text = 1 Then
+        If Number(TextBox29.Text) = 1 And Number(TextBox30.Text) = 1 Then
 
             Me.ComboBox1.SelectedItem = "Super-sample AA"
             Me.ComboBox1.SelectedIndex = 2
@@ -257,12 +258,12 @@ Partial Public Class Form1
         Me.TextBox33.Text = AaF
         ' The AAF choice is made here, before that overwrite, so the order of these two sections
         ' matters.
-        If TextBox33.Text = 0 Then
+        If Number(TextBox33.Text) = 0 Then
             Me.ComboBox2.SelectedItem = "Standard"
             Me.ComboBox2.SelectedIndex = 0
         End If
         ' &H3 is compared as the number 3, so the text "3" matches.
-        If TextBox33.Text = &H3 Then
+        If Number(TextBox33.Text) = &H3 Then
             Me.ComboBox2.SelectedItem = "Edge-detect"
             Me.ComboBox2.SelectedIndex = 1
         End If
@@ -278,23 +279,23 @@ Partial Public Class Form1
         Dim ENas As New System.Text.ASCIIEncoding
         Dim AAS As String = ENas.GetString(serializedas)
         Me.TextBox32.Text = AAS
-        If TextBox32.Text = 0 Then
+        If Number(TextBox32.Text) = 0 Then
             Me.ComboBox3.SelectedItem = "Standard:2,Edge-detect:12"
             Me.ComboBox3.SelectedIndex = 0
         End If
-        If TextBox32.Text = 2 Then
+        If Number(TextBox32.Text) = 2 Then
             Me.ComboBox3.SelectedItem = "Standard:2"
             Me.ComboBox3.SelectedIndex = 1
         End If
-        If TextBox32.Text = 4 Then
+        If Number(TextBox32.Text) = 4 Then
             Me.ComboBox3.SelectedItem = "Standard:4,Edge-detect:12"
             Me.ComboBox3.SelectedIndex = 2
         End If
-        If TextBox32.Text = 8 Then
+        If Number(TextBox32.Text) = 8 Then
             Me.ComboBox3.SelectedItem = "Standard:8,Edge-detect:24"
             Me.ComboBox3.SelectedIndex = 3
         End If
-        If TextBox32.Text = 16 Then
+        If Number(TextBox32.Text) = 16 Then
             Me.ComboBox3.SelectedItem = "Standard:16"
             Me.ComboBox3.SelectedIndex = 4
         End If
@@ -310,11 +311,11 @@ Partial Public Class Form1
         Me.TextBox33.Text = AA1
         ' AntiAlias values are offset by one: 1 selects index 0 and 2 selects index 1. Value 0 or
         ' anything above 2 selects nothing.
-        If TextBox33.Text = 1 Then
+        If Number(TextBox33.Text) = 1 Then
             Me.ComboBox4.SelectedItem = "Application Settings"
             Me.ComboBox4.SelectedIndex = 0
         End If
-        If TextBox33.Text = 2 Then
+        If Number(TextBox33.Text) = 2 Then
             Me.ComboBox4.SelectedItem = "User Defined"
             Me.ComboBox4.SelectedIndex = 1
         End If
@@ -330,23 +331,23 @@ Partial Public Class Form1
         Dim ENAniod As New System.Text.ASCIIEncoding
         Dim ANisod As String = ENAniod.GetString(serializedAnisoD)
         Me.TextBox34.Text = ANisod
-        If TextBox34.Text = 0 Then
+        If Number(TextBox34.Text) = 0 Then
             Me.ComboBox5.SelectedItem = "Application Settings"
             Me.ComboBox5.SelectedIndex = 0
         End If
-        If TextBox34.Text = 2 Then
+        If Number(TextBox34.Text) = 2 Then
             Me.ComboBox5.SelectedItem = "2x"
             Me.ComboBox5.SelectedIndex = 1
         End If
-        If TextBox34.Text = 4 Then
+        If Number(TextBox34.Text) = 4 Then
             Me.ComboBox5.SelectedItem = "4x"
             Me.ComboBox5.SelectedIndex = 2
         End If
-        If TextBox34.Text = 8 Then
+        If Number(TextBox34.Text) = 8 Then
             Me.ComboBox5.SelectedItem = "8x"
             Me.ComboBox5.SelectedIndex = 3
         End If
-        If TextBox34.Text = 16 Then
+        If Number(TextBox34.Text) = 16 Then
             Me.ComboBox5.SelectedItem = "16x"
             Me.ComboBox5.SelectedIndex = 4
         End If
@@ -362,23 +363,23 @@ Partial Public Class Form1
         Dim ENmvp As New System.Text.ASCIIEncoding
         Dim mvp As String = ENmvp.GetString(serializedMvp)
         Me.TextBox35.Text = mvp
-        If TextBox35.Text = 0 Then
+        If Number(TextBox35.Text) = 0 Then
             Me.ComboBox6.SelectedItem = "Off"
             Me.ComboBox6.SelectedIndex = 0
         End If
-        If TextBox35.Text = 1 Then
+        If Number(TextBox35.Text) = 1 Then
             Me.ComboBox6.SelectedItem = "AFR"
             Me.ComboBox6.SelectedIndex = 1
         End If
-        If TextBox35.Text = 2 Then
+        If Number(TextBox35.Text) = 2 Then
             Me.ComboBox6.SelectedItem = "Scissors"
             Me.ComboBox6.SelectedIndex = 2
         End If
-        If TextBox35.Text = 3 Then
+        If Number(TextBox35.Text) = 3 Then
             Me.ComboBox6.SelectedItem = "Checker board"
             Me.ComboBox6.SelectedIndex = 3
         End If
-        If TextBox35.Text = 4 Then
+        If Number(TextBox35.Text) = 4 Then
             Me.ComboBox6.SelectedItem = "Super AA"
             Me.ComboBox6.SelectedIndex = 4
         End If
@@ -392,7 +393,7 @@ Partial Public Class Form1
         Dim serializedDisableOGL10BitPixelFormats As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableOGL10BitPixelFormats", Nothing)
         Dim ENDop As New System.Text.ASCIIEncoding
         ' Read as a number, like EnableUlps; the value is shown in decimal.
-        Dim DOp As Long = serializedDisableOGL10BitPixelFormats
+        Dim DOp As Object = If(TypeOf serializedDisableOGL10BitPixelFormats Is Byte(), ENDop.GetString(serializedDisableOGL10BitPixelFormats), CLng(serializedDisableOGL10BitPixelFormats))
         Me.TextBox36.Text = DOp
 
         '(Category)Equivalent of AAF for compounded modes
@@ -416,7 +417,7 @@ Partial Public Class Form1
         End If
         Dim serializedMt As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTEnable", Nothing)
         Dim ENmt As New System.Text.ASCIIEncoding
-        Dim mt As Long = serializedMt
+        Dim mt As Object = If(TypeOf serializedMt Is Byte(), ENmt.GetString(serializedMt), CLng(serializedMt))
         Me.TextBox38.Text = mt
 
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMinWorkerThreads", Nothing) Is Nothing Then
@@ -425,7 +426,7 @@ Partial Public Class Form1
         Dim Mival As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMinWorkerThreads", Nothing)
         Dim Minval As New System.Text.ASCIIEncoding
         ' Shown in decimal exactly as read. The value is not compared with the maximum below.
-        Dim Minval1 As Long = Mival
+        Dim Minval1 As Object = If(TypeOf Mival Is Byte(), Minval.GetString(Mival), CLng(Mival))
         Me.TextBox39.Text = Minval1
 
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMaxWorkerThreads", Nothing) Is Nothing Then
@@ -434,7 +435,7 @@ Partial Public Class Form1
         Dim maxVal As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMaxWorkerThreads", Nothing)
         Dim ENmax As New System.Text.ASCIIEncoding
         ' Shown in decimal exactly as read.
-        Dim max1 As Long = maxVal
+        Dim max1 As Object = If(TypeOf maxVal Is Byte(), ENmax.GetString(maxVal), CLng(maxVal))
         Me.TextBox40.Text = max1
         '(Category)OGLConvertTextures32To16
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLConvertTextures32To16", Nothing) Is Nothing Then
@@ -442,7 +443,7 @@ Partial Public Class Form1
         End If
         Dim texV As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLConvertTextures32To16", Nothing)
         Dim Tex16 As New System.Text.ASCIIEncoding
-        Dim Tex161 As Long = texV
+        Dim Tex161 As Object = If(TypeOf texV Is Byte(), Tex16.GetString(texV), CLng(texV))
         Me.TextBox41.Text = Tex161
 
         '(Category)DisableForceUvdToSclk
@@ -453,7 +454,7 @@ Partial Public Class Form1
         Dim ENFsUp As New System.Text.ASCIIEncoding
         ' Read as a number from the instance key. A REG_DWORD is widened from a signed Integer as
         ' above.
-        Dim FsUp As Long = FsUpE
+        Dim FsUp As Object = If(TypeOf FsUpE Is Byte(), ENFsUp.GetString(FsUpE), CLng(FsUpE))
         Me.TextBox45.Text = FsUp
         '(Category)DisablePCIEx1LaneUVD(TextBox46)
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEx1LaneUVD", Nothing) Is Nothing Then
@@ -462,7 +463,7 @@ Partial Public Class Form1
         Dim LaneUvd As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEx1LaneUVD", Nothing)
         Dim ENLaneUvd As New System.Text.ASCIIEncoding
         ' Read as a number from the instance key, the same as DisableForceUvdToSclk.
-        Dim LaneUvd1 As Long = LaneUvd
+        Dim LaneUvd1 As Object = If(TypeOf LaneUvd Is Byte(), ENLaneUvd.GetString(LaneUvd), CLng(LaneUvd))
         Me.TextBox46.Text = LaneUvd1
         '(Category)PP_ULPSDelayIntervalInMilliSeconds(TextBox47)
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_ULPSDelayIntervalInMilliSeconds", Nothing) Is Nothing Then
@@ -472,7 +473,7 @@ Partial Public Class Form1
         Dim ENPpUlps As New System.Text.ASCIIEncoding
         ' The name gives milliseconds as the unit. The number is shown as stored, with no
         ' conversion.
-        Dim PpUlps1 As Long = PpUlpsg
+        Dim PpUlps1 As Object = If(TypeOf PpUlpsg Is Byte(), ENPpUlps.GetString(PpUlpsg), CLng(PpUlpsg))
         Me.TextBox47.Text = PpUlps1
         'Class{4D36E968-E325-11CE-BFC1-08002BE10318}\0000/AnisotropyOptimise(TextBox48)
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "AnisotropyOptimise", Nothing) Is Nothing Then
@@ -481,7 +482,7 @@ Partial Public Class Form1
         Dim Aopt As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "AnisotropyOptimise", Nothing)
         Dim ENAopt As New System.Text.ASCIIEncoding
         ' Read from the instance key as a number, not from UMD.
-        Dim Aopt1 As Long = Aopt
+        Dim Aopt1 As Object = If(TypeOf Aopt Is Byte(), ENAopt.GetString(Aopt), CLng(Aopt))
         Me.TextBox48.Text = Aopt1
         'Class{4D36E968-E325-11CE-BFC1-08002BE10318}\0000/TrilinearOptimise(TextBox49)
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "TrilinearOptimise", Nothing) Is Nothing Then
@@ -490,7 +491,7 @@ Partial Public Class Form1
         Dim Torp As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "TrilinearOptimise", Nothing)
         Dim ENTorp As New System.Text.ASCIIEncoding
         ' Read from the instance key as a number, not from UMD.
-        Dim Torp1 As Long = Torp
+        Dim Torp1 As Object = If(TypeOf Torp Is Byte(), ENTorp.GetString(Torp), CLng(Torp))
         Me.TextBox49.Text = Torp1
         '(Category)ForceDirtyAll(TextBox50.Text)
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ForceDirtyAll", Nothing) Is Nothing Then
@@ -499,7 +500,7 @@ Partial Public Class Form1
         Dim Ftyp As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ForceDirtyAll", Nothing)
         Dim ENFtyp As New System.Text.ASCIIEncoding
         ' Read from the instance key as a number.
-        Dim Ftyp1 As Long = Ftyp
+        Dim Ftyp1 As Object = If(TypeOf Ftyp Is Byte(), ENFtyp.GetString(Ftyp), CLng(Ftyp))
         Me.TextBox50.Text = Ftyp1
         '(Category)ClipOptimizations(TextBox51.Text)
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ClipOptimizations", Nothing) Is Nothing Then
@@ -508,7 +509,7 @@ Partial Public Class Form1
         Dim Cliop As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ClipOptimizations", Nothing)
         Dim ENCliop As New System.Text.ASCIIEncoding
         ' Read from the instance key as a number. This is the last value filled during Load.
-        Dim Cliop1 As Long = Cliop
+        Dim Cliop1 As Object = If(TypeOf Cliop Is Byte(), ENCliop.GetString(Cliop), CLng(Cliop))
         Me.TextBox51.Text = Cliop1
     End Sub
 End Class

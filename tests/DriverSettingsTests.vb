@@ -2,11 +2,15 @@ Public Class DriverSettingsTests
     <Fact>
     Public Sub LoadCreatesAnAbsentValueWithThePlaceholderAndLeavesTheOthers()
         Seed()
-        Registry.LocalMachine.OpenSubKey(Key.Substring(19) & "\UMD", True).DeleteValue("CatalystAI")
+        For Each n In {"CatalystAI", "ASE", "AAF", "AntiAliasSamples"}
+            Registry.LocalMachine.OpenSubKey(Key.Substring(19) & "\UMD", True).DeleteValue(n)
+        Next
+        Registry.LocalMachine.OpenSubKey(Key.Substring(19), True).DeleteValue("EnableUlps")
         Registry.SetValue(Key & "\UMD", "TFQ", New Byte() {49, 0}, RegistryValueKind.Binary)
         Using f = Shown()
             Assert.Equal(New Byte() {68, 78, 65, 32}, Umd("CatalystAI"))
-            Assert.Equal("DNA ", f.TextBox13.Text)
+            Assert.Equal({"DNA ", "DNA ", "0"}, {f.TextBox13.Text, f.TextBox25.Text, f.TextBox51.Text})
+            Assert.Equal({-1, -1, -1}, {f.ComboBox1.SelectedIndex, f.ComboBox2.SelectedIndex, f.ComboBox3.SelectedIndex})
             Assert.Equal(New Byte() {49, 0}, Umd("TFQ"))
         End Using
     End Sub
@@ -42,16 +46,21 @@ Public Class DriverSettingsTests
     End Sub
 
     <Fact>
-    Public Sub TextThatIsNoNumberStopsTheWriteThere()
+    Public Sub TextThatIsNoNumberWritesNothingAndTheRestIsWritten()
         Seed()
         Using f = Shown()
             f.TabControl1.SelectedTab = f.TabPage2
             f.TextBox13.Text = "1"
             f.TextBox8.Text = "x"
             f.TextBox9.Text = "1"
-            Assert.Throws(Of InvalidCastException)(Sub() f.Button4.PerformClick())
+            f.TextBox25.Text = ""
+            f.TextBox51.Text = "1"
+            f.Button4.PerformClick()
             Assert.Equal(New Byte() {49, 0, 0, 0}, Umd("CatalystAI"))
-            Assert.Equal(New Byte() {48, 0}, Umd("ExportCompressedTex"))
+            Assert.Equal(New Byte() {48, 0}, Umd("EnableTripleBuffering"))
+            Assert.Equal(New Byte() {49, 0, 0, 0}, Umd("ExportCompressedTex"))
+            Assert.Equal(0, Registry.GetValue(Key, "EnableUlps", Nothing))
+            Assert.Equal(1, Registry.GetValue(Key, "ClipOptimizations", Nothing))
         End Using
     End Sub
 End Class
