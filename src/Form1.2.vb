@@ -23,28 +23,28 @@ Partial Public Class Form1
         Dim Bios As Object
         Dim ASCIIEncoding_Bios As New System.Text.ASCIIEncoding()
         Dim Bios_Converted As String
-        ' No marker is created for this value, so it must already exist as a byte array, because
-        ' the Nothing default leaves nothing to decode.
+        ' No marker is created for this value. When it or the key is missing, GetValue gives
+        ' Nothing and an empty array is decoded, so the box is left empty.
         Bios = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HardwareInformation.BiosString", Nothing)
         ' The bytes are decoded as UTF-16 with two bytes per character, so a 16-byte value becomes
         ' 8 characters.
-        Bios_Converted = System.Text.Encoding.Unicode.GetString(CType(Bios, Byte()))
+        Bios_Converted = System.Text.Encoding.Unicode.GetString(If(CType(Bios, Byte()), New Byte() {}))
         TextBox20.Text = Bios_Converted
 
         Dim GPU_Chip As Object
         Dim ASCIIEncoding_GPU_Chip As New System.Text.ASCIIEncoding()
         Dim GPU_Chip_Converted As String
         ' The chip type and the DAC type below are read and decoded the same way as the BIOS
-        ' string and need the same existing byte-array value.
+        ' string.
         GPU_Chip = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HardwareInformation.ChipType", Nothing)
-        GPU_Chip_Converted = System.Text.Encoding.Unicode.GetString(CType(GPU_Chip, Byte()))
+        GPU_Chip_Converted = System.Text.Encoding.Unicode.GetString(If(CType(GPU_Chip, Byte()), New Byte() {}))
         TextBox21.Text = GPU_Chip_Converted
 
         Dim DAC As Object
         Dim ASCIIEncoding_DAC As New System.Text.ASCIIEncoding()
         Dim DAC_Converted As String
         DAC = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HardwareInformation.DacType", Nothing)
-        DAC_Converted = System.Text.Encoding.Unicode.GetString(CType(DAC, Byte()))
+        DAC_Converted = System.Text.Encoding.Unicode.GetString(If(CType(DAC, Byte()), New Byte() {}))
         TextBox22.Text = DAC_Converted
 
         ' The pattern is check, create, then read. The marker is written only when the value is

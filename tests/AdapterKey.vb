@@ -19,7 +19,7 @@ Module AdapterKey
         Registry.SetValue(Key, "HardwareInformation.BiosString", Text.Encoding.Unicode.GetBytes("113-B00"), RegistryValueKind.Binary)
         Registry.SetValue(Key, "HardwareInformation.ChipType", Text.Encoding.Unicode.GetBytes("Chip"), RegistryValueKind.Binary)
         Registry.SetValue(Key, "HardwareInformation.DacType", Text.Encoding.Unicode.GetBytes("DAC"), RegistryValueKind.Binary)
-        Registry.SetValue(Key, "HardwareInformation.MemorySize", 2147483648L, RegistryValueKind.QWord)
+        Registry.SetValue(Key, "HardwareInformation.MemorySize", &H80000000, RegistryValueKind.DWord)
     End Sub
 
     ' A form shown over the key, so that Form1_Load has run.

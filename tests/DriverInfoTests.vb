@@ -13,5 +13,9 @@ Public Class DriverInfoTests
                          {f.TextBox1.Text, f.TextBox2.Text, f.TextBox3.Text, f.TextBox4.Text, f.TextBox5.Text, f.TextBox6.Text,
                           f.TextBox20.Text, f.TextBox21.Text, f.TextBox22.Text, f.TextBox23.Text})
         End Using
+        Registry.LocalMachine.OpenSubKey(Key.Substring(19), True).DeleteValue("HardwareInformation.BiosString")
+        Using f = Shown()
+            Assert.Equal({"", "Chip", "0"}, {f.TextBox20.Text, f.TextBox21.Text, f.TextBox51.Text})
+        End Using
     End Sub
 End Class
