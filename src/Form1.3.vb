@@ -486,8 +486,9 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' A box's text as a number, for the comparisons here and in the reads. Empty or non-numeric
-    ''' text, such as the placeholder, gives NaN, which equals no number, so it matches no branch.
+    ''' A box's text as a number, for the comparisons here, in Form1_Load and in Button3_Click.
+    ''' Empty or non-numeric text, such as the placeholder, gives NaN, which equals no number, so
+    ''' it matches no branch.
     ''' </summary>
     Private Function Number(ByVal text As String) As Double
         If IsNumeric(text) Then Return text
