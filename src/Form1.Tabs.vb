@@ -56,7 +56,7 @@ Partial Public Class Form1
     ''' list depends on that stride. The list is cleared first, so every visibility change shows
     ''' each running process once.
     ''' </summary>
-    Private Sub escherm() Handles ListBox1.VisibleChanged
+    Private Sub ListProcesses() Handles ListBox1.VisibleChanged
         ListBox1.Items.Clear()
         For Each process1 As Process In Process.GetProcesses()
             Dim first As Integer = ListBox1.Items.Count
@@ -179,7 +179,7 @@ Partial Public Class Form1
         MsgBox("text changed in " & CType(sender, TextBox).Name)
     End Sub
 
-    Private Sub escherm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.VisibleChanged
+    Private Sub ListBox1_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.VisibleChanged
 
     End Sub
 End Class
