@@ -21,7 +21,6 @@ Partial Public Class Form1
         TextBox6.Text = CType(Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ProviderName", ""), String)
 
         Dim Bios As Object
-        Dim ASCIIEncoding_Bios As New System.Text.ASCIIEncoding()
         Dim Bios_Converted As String
         ' No marker is created for this value. When it or the key is missing, GetValue gives
         ' Nothing and an empty array is decoded, so the box is left empty.
@@ -32,7 +31,6 @@ Partial Public Class Form1
         TextBox20.Text = Bios_Converted
 
         Dim GPU_Chip As Object
-        Dim ASCIIEncoding_GPU_Chip As New System.Text.ASCIIEncoding()
         Dim GPU_Chip_Converted As String
         ' The chip type and the DAC type below are read and decoded the same way as the BIOS
         ' string.
@@ -41,7 +39,6 @@ Partial Public Class Form1
         TextBox21.Text = GPU_Chip_Converted
 
         Dim DAC As Object
-        Dim ASCIIEncoding_DAC As New System.Text.ASCIIEncoding()
         Dim DAC_Converted As String
         DAC = Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HardwareInformation.DacType", Nothing)
         DAC_Converted = System.Text.Encoding.Unicode.GetString(If(CType(DAC, Byte()), New Byte() {}))

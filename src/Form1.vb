@@ -24,7 +24,6 @@ Partial Public Class Form1
 
         '(Category)Video BIOS Information
         Dim serializedvbbiosb As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HardwareInformation.BiosString", Nothing) 'Video BIOS revision number.
-        Dim ASCIIEnconvbbiosb As New System.Text.ASCIIEncoding
         ' Decodes the binary value as UTF-16 little-endian, two bytes per character, so 12 bytes
         ' give 6 characters. Terminating zero characters in the data stay in the text. A missing
         ' value or key leaves the box empty.
@@ -33,21 +32,18 @@ Partial Public Class Form1
 
         '(Category)GPU Chip type
         Dim serializedgpuc As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HardwareInformation.ChipType", Nothing) 'Chip type
-        Dim ASCIIEnconvgpuc As New System.Text.ASCIIEncoding
         ' Same UTF-16 decoding as the BIOS string.
         Dim utf200 As String = System.Text.Encoding.Unicode.GetString(If(serializedgpuc, New Byte() {}))
         Me.TextBox21.Text = utf200
 
         '(Category)DAC type
         Dim serializedDtype As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HardwareInformation.DacType", Nothing)
-        Dim ASCIIEnconverDtype As New System.Text.ASCIIEncoding
         ' Same UTF-16 decoding as the BIOS string.
         Dim utf16Dtype As String = System.Text.Encoding.Unicode.GetString(If(serializedDtype, New Byte() {}))
         Me.TextBox22.Text = utf16Dtype
 
         '(Category)The amount of dedicated video RAM
         Dim volume00 As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HardwareInformation.MemorySize", Nothing)
-        Dim ASciiencryVolume00 As New System.Text.ASCIIEncoding
         Dim volumeR As Decimal
         ' Relies on implicit conversion from the registry Object. The code treats the stored
         ' number as a size in bytes. A REG_DWORD comes back as a signed Integer, so 2 GB and more
