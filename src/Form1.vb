@@ -33,8 +33,8 @@ Partial Public Class Form1
         '(Category)GPU Chip type
         Dim serializedgpuc As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HardwareInformation.ChipType", Nothing) 'Chip type
         ' Same UTF-16 decoding as the BIOS string.
-        Dim utf200 As String = System.Text.Encoding.Unicode.GetString(If(serializedgpuc, New Byte() {}))
-        Me.TextBox21.Text = utf200
+        Dim utf16Chip As String = System.Text.Encoding.Unicode.GetString(If(serializedgpuc, New Byte() {}))
+        Me.TextBox21.Text = utf16Chip
 
         '(Category)DAC type
         Dim serializedDtype As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HardwareInformation.DacType", Nothing)
@@ -43,18 +43,18 @@ Partial Public Class Form1
         Me.TextBox22.Text = utf16Dtype
 
         '(Category)The amount of dedicated video RAM
-        Dim volume00 As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HardwareInformation.MemorySize", Nothing)
-        Dim volumeR As Decimal
+        Dim serializedMemorySize As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HardwareInformation.MemorySize", Nothing)
+        Dim MemorySize As Decimal
         ' Relies on implicit conversion from the registry Object. The code treats the stored
         ' number as a size in bytes. A REG_DWORD comes back as a signed Integer, so 2 GB and more
         ' is taken back as unsigned.
-        volumeR = volume00
-        If TypeOf volume00 Is Integer AndAlso volumeR < 0 Then volumeR += 4294967296D
+        MemorySize = serializedMemorySize
+        If TypeOf serializedMemorySize Is Integer AndAlso MemorySize < 0 Then MemorySize += 4294967296D
         ' Divides by 1024^2 = 1048576 and rounds to two decimals. Double.Parse then drops trailing
         ' zeros: 2147483648 gives "2048.00", then 2048, shown as "2048 MB". 1000000000 gives
         ' "953.67 MB". Formatting and parsing both use the current culture, so the round trip also
         ' holds where the decimal separator is a comma.
-        Me.TextBox23.Text = Double.Parse(Decimal.Divide(volumeR, 1024 ^ 2).ToString("##0.00")) & " " & "MB"
+        Me.TextBox23.Text = Double.Parse(Decimal.Divide(MemorySize, 1024 ^ 2).ToString("##0.00")) & " " & "MB"
 
         '(Category)UMD
         '(1)Catalyst(AI)
@@ -67,49 +67,49 @@ Partial Public Class Form1
         End If
         ' Read after the create step, so a value that was just written comes back here as a byte
         ' array.
-        Dim serializedBf As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "CatalystAI", Nothing)
-        Dim encrypticBf As New System.Text.ASCIIEncoding
+        Dim serializedCatalystAI As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "CatalystAI", Nothing)
+        Dim ENCatalystAI As New System.Text.ASCIIEncoding
         ' ASCII decoding maps each byte to one character, so the four-byte placeholder shows as
         ' four characters. Any byte above 127 shows as '?'.
-        Dim AD02Bf As String = encrypticBf.GetString(serializedBf)
-        Me.TextBox13.Text = AD02Bf
+        Dim CatalystAI As String = ENCatalystAI.GetString(serializedCatalystAI)
+        Me.TextBox13.Text = CatalystAI
 
         '(2)TFQ
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TFQ", Nothing) Is Nothing Then
             ' Same create-if-absent step as CatalystAI. Only a missing value gets the placeholder.
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TFQ", New Byte(3) {68, 78, 65, 32}, RegistryValueKind.Binary)
         End If
-        Dim serializedTFQbf As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TFQ", Nothing)
-        Dim TFQbf As New System.Text.ASCIIEncoding
-        Dim AD2TFQ As String = TFQbf.GetString(serializedTFQbf)
-        Me.TextBox27.Text = AD2TFQ
+        Dim serializedTFQ As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TFQ", Nothing)
+        Dim ENTFQ As New System.Text.ASCIIEncoding
+        Dim TFQ As String = ENTFQ.GetString(serializedTFQ)
+        Me.TextBox27.Text = TFQ
 
         '(3)SurfaceFormatReplacements
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "SurfaceFormatReplacements", Nothing) Is Nothing Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "SurfaceFormatReplacements", New Byte(3) {68, 78, 65, 32}, RegistryValueKind.Binary)
         End If
-        Dim serializedSfrbf As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "SurfaceFormatReplacements", Nothing)
-        Dim SfrbF As New System.Text.ASCIIEncoding
-        Dim Sfr As String = SfrbF.GetString(serializedSfrbf)
+        Dim serializedSfr As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "SurfaceFormatReplacements", Nothing)
+        Dim ENSfr As New System.Text.ASCIIEncoding
+        Dim Sfr As String = ENSfr.GetString(serializedSfr)
         Me.TextBox28.Text = Sfr
 
         '(4)EnableTripleBuffering
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "EnableTripleBuffering", Nothing) Is Nothing Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "EnableTripleBuffering", New Byte(3) {68, 78, 65, 32}, RegistryValueKind.Binary)
         End If
-        Dim serializedEtbf As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "EnableTripleBuffering", Nothing)
-        Dim EtbbF As New System.Text.ASCIIEncoding
-        Dim eTravelmaeter As String = EtbbF.GetString(serializedEtbf)
-        Me.TextBox8.Text = eTravelmaeter
+        Dim serializedEtb As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "EnableTripleBuffering", Nothing)
+        Dim ENEtb As New System.Text.ASCIIEncoding
+        Dim Etb As String = ENEtb.GetString(serializedEtb)
+        Me.TextBox8.Text = Etb
 
         '(5)ExportCompressedTex(Disables cTex generation and relies upon decoding binary DDS texture.)
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ExportCompressedTex", Nothing) Is Nothing Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ExportCompressedTex", New Byte(3) {68, 78, 65, 32}, RegistryValueKind.Binary)
         End If
-        Dim serializedEctf As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ExportCompressedTex", Nothing)
-        Dim ECTtf As New System.Text.ASCIIEncoding
-        Dim ECTc As String = ECTtf.GetString(serializedEctf)
-        Me.TextBox9.Text = ECTc
+        Dim serializedEct As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ExportCompressedTex", Nothing)
+        Dim ENEct As New System.Text.ASCIIEncoding
+        Dim Ect As String = ENEct.GetString(serializedEct)
+        Me.TextBox9.Text = Ect
 
         '(6)ForceZBufferDepth
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceZBufferDepth", Nothing) Is Nothing Then
@@ -124,10 +124,10 @@ Partial Public Class Form1
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceZBufferDepth_SET", Nothing) Is Nothing Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceZBufferDepth_SET", New Byte(3) {68, 78, 65, 32}, RegistryValueKind.Binary)
         End If
-        Dim serializedFzbFs As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceZBufferDepth_SET", Nothing)
-        Dim FZBFs As New System.Text.ASCIIEncoding
-        Dim FZBs As String = FZBFs.GetString(serializedFzbFs)
-        Me.TextBox15.Text = FZBs
+        Dim serializedFzbSet As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceZBufferDepth_SET", Nothing)
+        Dim ENFzbSet As New System.Text.ASCIIEncoding
+        Dim FzbSet As String = ENFzbSet.GetString(serializedFzbSet)
+        Me.TextBox15.Text = FzbSet
 
         '(8)GI
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "GI", Nothing) Is Nothing Then
@@ -143,9 +143,9 @@ Partial Public Class Form1
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "HighQualityAF", New Byte(3) {68, 78, 65, 32}, RegistryValueKind.Binary)
         End If
         Dim serializedHqAf As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "HighQualityAF", Nothing)
-        Dim EncryptHqAf As New System.Text.ASCIIEncoding
-        Dim ConvertHqOf As String = EncryptHqAf.GetString(serializedHqAf)
-        Me.TextBox12.Text = ConvertHqOf
+        Dim ENHqAf As New System.Text.ASCIIEncoding
+        Dim HqAf As String = ENHqAf.GetString(serializedHqAf)
+        Me.TextBox12.Text = HqAf
 
         '(10)TextureLod
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TextureLod", Nothing) Is Nothing Then
@@ -153,8 +153,8 @@ Partial Public Class Form1
         End If
         Dim serializedTl As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TextureLod", Nothing)
         Dim ENtl As New System.Text.ASCIIEncoding
-        Dim Tl_Gasoline As String = ENtl.GetString(serializedTl)
-        Me.TextBox7.Text = Tl_Gasoline
+        Dim Tl As String = ENtl.GetString(serializedTl)
+        Me.TextBox7.Text = Tl
 
         '(11)TextureOpt
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TextureOpt", Nothing) Is Nothing Then
@@ -422,39 +422,39 @@ Partial Public Class Form1
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMinWorkerThreads", Nothing) Is Nothing Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMinWorkerThreads", New Byte(3) {68, 78, 65, 32}, RegistryValueKind.Binary)
         End If
-        Dim Mival As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMinWorkerThreads", Nothing)
-        Dim Minval As New System.Text.ASCIIEncoding
+        Dim serializedMinThreads As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMinWorkerThreads", Nothing)
+        Dim ENMinThreads As New System.Text.ASCIIEncoding
         ' Shown in decimal exactly as read. The value is not compared with the maximum below.
-        Dim Minval1 As Object = If(TypeOf Mival Is Byte(), Minval.GetString(Mival), CLng(Mival))
-        Me.TextBox39.Text = Minval1
+        Dim MinThreads As Object = If(TypeOf serializedMinThreads Is Byte(), ENMinThreads.GetString(serializedMinThreads), CLng(serializedMinThreads))
+        Me.TextBox39.Text = MinThreads
 
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMaxWorkerThreads", Nothing) Is Nothing Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMaxWorkerThreads", New Byte(3) {68, 78, 65, 32}, RegistryValueKind.Binary)
         End If
-        Dim maxVal As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMaxWorkerThreads", Nothing)
-        Dim ENmax As New System.Text.ASCIIEncoding
+        Dim serializedMaxThreads As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMaxWorkerThreads", Nothing)
+        Dim ENMaxThreads As New System.Text.ASCIIEncoding
         ' Shown in decimal exactly as read.
-        Dim max1 As Object = If(TypeOf maxVal Is Byte(), ENmax.GetString(maxVal), CLng(maxVal))
-        Me.TextBox40.Text = max1
+        Dim MaxThreads As Object = If(TypeOf serializedMaxThreads Is Byte(), ENMaxThreads.GetString(serializedMaxThreads), CLng(serializedMaxThreads))
+        Me.TextBox40.Text = MaxThreads
         '(Category)OGLConvertTextures32To16
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLConvertTextures32To16", Nothing) Is Nothing Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLConvertTextures32To16", New Byte(3) {68, 78, 65, 32}, RegistryValueKind.Binary)
         End If
-        Dim texV As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLConvertTextures32To16", Nothing)
-        Dim Tex16 As New System.Text.ASCIIEncoding
-        Dim Tex161 As Object = If(TypeOf texV Is Byte(), Tex16.GetString(texV), CLng(texV))
-        Me.TextBox41.Text = Tex161
+        Dim serializedTex16 As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLConvertTextures32To16", Nothing)
+        Dim ENTex16 As New System.Text.ASCIIEncoding
+        Dim Tex16 As Object = If(TypeOf serializedTex16 Is Byte(), ENTex16.GetString(serializedTex16), CLng(serializedTex16))
+        Me.TextBox41.Text = Tex16
 
         '(Category)DisableForceUvdToSclk
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableForceUvdToSclk", Nothing) Is Nothing Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableForceUvdToSclk", New Byte(3) {68, 78, 65, 32}, RegistryValueKind.Binary)
         End If
-        Dim FsUpE As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableForceUvdToSclk", Nothing)
-        Dim ENFsUp As New System.Text.ASCIIEncoding
+        Dim serializedUvdSclk As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableForceUvdToSclk", Nothing)
+        Dim ENUvdSclk As New System.Text.ASCIIEncoding
         ' Read as a number from the instance key. A REG_DWORD is widened from a signed Integer as
         ' above.
-        Dim FsUp As Object = If(TypeOf FsUpE Is Byte(), ENFsUp.GetString(FsUpE), CLng(FsUpE))
-        Me.TextBox45.Text = FsUp
+        Dim UvdSclk As Object = If(TypeOf serializedUvdSclk Is Byte(), ENUvdSclk.GetString(serializedUvdSclk), CLng(serializedUvdSclk))
+        Me.TextBox45.Text = UvdSclk
         '(Category)DisablePCIEx1LaneUVD(TextBox46)
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEx1LaneUVD", Nothing) Is Nothing Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEx1LaneUVD", New Byte(3) {68, 78, 65, 32}, RegistryValueKind.Binary)
@@ -487,20 +487,20 @@ Partial Public Class Form1
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "TrilinearOptimise", Nothing) Is Nothing Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "TrilinearOptimise", New Byte(3) {68, 78, 65, 32}, RegistryValueKind.Binary)
         End If
-        Dim Torp As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "TrilinearOptimise", Nothing)
-        Dim ENTorp As New System.Text.ASCIIEncoding
+        Dim serializedTopt As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "TrilinearOptimise", Nothing)
+        Dim ENTopt As New System.Text.ASCIIEncoding
         ' Read from the instance key as a number, not from UMD.
-        Dim Torp1 As Object = If(TypeOf Torp Is Byte(), ENTorp.GetString(Torp), CLng(Torp))
-        Me.TextBox49.Text = Torp1
+        Dim Topt As Object = If(TypeOf serializedTopt Is Byte(), ENTopt.GetString(serializedTopt), CLng(serializedTopt))
+        Me.TextBox49.Text = Topt
         '(Category)ForceDirtyAll(TextBox50.Text)
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ForceDirtyAll", Nothing) Is Nothing Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ForceDirtyAll", New Byte(3) {68, 78, 65, 32}, RegistryValueKind.Binary)
         End If
-        Dim Ftyp As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ForceDirtyAll", Nothing)
-        Dim ENFtyp As New System.Text.ASCIIEncoding
+        Dim serializedFda As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ForceDirtyAll", Nothing)
+        Dim ENFda As New System.Text.ASCIIEncoding
         ' Read from the instance key as a number.
-        Dim Ftyp1 As Object = If(TypeOf Ftyp Is Byte(), ENFtyp.GetString(Ftyp), CLng(Ftyp))
-        Me.TextBox50.Text = Ftyp1
+        Dim Fda As Object = If(TypeOf serializedFda Is Byte(), ENFda.GetString(serializedFda), CLng(serializedFda))
+        Me.TextBox50.Text = Fda
         '(Category)ClipOptimizations(TextBox51.Text)
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ClipOptimizations", Nothing) Is Nothing Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ClipOptimizations", New Byte(3) {68, 78, 65, 32}, RegistryValueKind.Binary)
