@@ -166,9 +166,7 @@ Partial Public Class Form1
         For Each ctrl As Control In myControlIN.Controls
             UpdateControls(ctrl)
             If TypeOf (ctrl) Is TextBox Then
-                Dim thisTextBox As TextBox = CType(ctrl, TextBox)
-
-                AddHandler thisTextBox.TextChanged, AddressOf TextBox_TextChanged
+                AddHandler ctrl.TextChanged, AddressOf TextBox_TextChanged
             End If
         Next
     End Sub
