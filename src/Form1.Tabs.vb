@@ -79,7 +79,8 @@ Partial Public Class Form1
                 ListBox1.Items.Add("Peak Working Set: " & Double.Parse((process1.PeakWorkingSet64 / 1048576).ToString("##0")) & " MB")
                 ListBox1.Items.Add("")
             Catch ex As InvalidOperationException
-                ' Under Mono a process that ends while listed throws: leave it out whole, as Windows' snapshot does.
+                ' Under Mono a process that ends while listed throws: leave it out whole, as the
+                ' Windows snapshot does.
                 Do While ListBox1.Items.Count > first
                     ListBox1.Items.RemoveAt(first)
                 Loop

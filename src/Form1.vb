@@ -459,30 +459,30 @@ Partial Public Class Form1
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEx1LaneUVD", Nothing) Is Nothing Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEx1LaneUVD", New Byte(3) {68, 78, 65, 32}, RegistryValueKind.Binary)
         End If
-        Dim LaneUvd As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEx1LaneUVD", Nothing)
+        Dim serializedLaneUvd As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEx1LaneUVD", Nothing)
         Dim ENLaneUvd As New System.Text.ASCIIEncoding
         ' Read as a number from the instance key, the same as DisableForceUvdToSclk.
-        Dim LaneUvd1 As Object = If(TypeOf LaneUvd Is Byte(), ENLaneUvd.GetString(LaneUvd), CLng(LaneUvd))
-        Me.TextBox46.Text = LaneUvd1
+        Dim LaneUvd As Object = If(TypeOf serializedLaneUvd Is Byte(), ENLaneUvd.GetString(serializedLaneUvd), CLng(serializedLaneUvd))
+        Me.TextBox46.Text = LaneUvd
         '(Category)PP_ULPSDelayIntervalInMilliSeconds(TextBox47)
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_ULPSDelayIntervalInMilliSeconds", Nothing) Is Nothing Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_ULPSDelayIntervalInMilliSeconds", New Byte(3) {68, 78, 65, 32}, RegistryValueKind.Binary)
         End If
-        Dim PpUlpsg As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_ULPSDelayIntervalInMilliSeconds", Nothing)
+        Dim serializedPpUlps As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_ULPSDelayIntervalInMilliSeconds", Nothing)
         Dim ENPpUlps As New System.Text.ASCIIEncoding
         ' The name gives milliseconds as the unit. The number is shown as stored, with no
         ' conversion.
-        Dim PpUlps1 As Object = If(TypeOf PpUlpsg Is Byte(), ENPpUlps.GetString(PpUlpsg), CLng(PpUlpsg))
-        Me.TextBox47.Text = PpUlps1
+        Dim PpUlps As Object = If(TypeOf serializedPpUlps Is Byte(), ENPpUlps.GetString(serializedPpUlps), CLng(serializedPpUlps))
+        Me.TextBox47.Text = PpUlps
         'Class{4D36E968-E325-11CE-BFC1-08002BE10318}\0000/AnisotropyOptimise(TextBox48)
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "AnisotropyOptimise", Nothing) Is Nothing Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "AnisotropyOptimise", New Byte(3) {68, 78, 65, 32}, RegistryValueKind.Binary)
         End If
-        Dim Aopt As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "AnisotropyOptimise", Nothing)
+        Dim serializedAopt As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "AnisotropyOptimise", Nothing)
         Dim ENAopt As New System.Text.ASCIIEncoding
         ' Read from the instance key as a number, not from UMD.
-        Dim Aopt1 As Object = If(TypeOf Aopt Is Byte(), ENAopt.GetString(Aopt), CLng(Aopt))
-        Me.TextBox48.Text = Aopt1
+        Dim Aopt As Object = If(TypeOf serializedAopt Is Byte(), ENAopt.GetString(serializedAopt), CLng(serializedAopt))
+        Me.TextBox48.Text = Aopt
         'Class{4D36E968-E325-11CE-BFC1-08002BE10318}\0000/TrilinearOptimise(TextBox49)
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "TrilinearOptimise", Nothing) Is Nothing Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "TrilinearOptimise", New Byte(3) {68, 78, 65, 32}, RegistryValueKind.Binary)
@@ -505,10 +505,10 @@ Partial Public Class Form1
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ClipOptimizations", Nothing) Is Nothing Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ClipOptimizations", New Byte(3) {68, 78, 65, 32}, RegistryValueKind.Binary)
         End If
-        Dim Cliop As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ClipOptimizations", Nothing)
+        Dim serializedCliop As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ClipOptimizations", Nothing)
         Dim ENCliop As New System.Text.ASCIIEncoding
         ' Read from the instance key as a number. This is the last value filled during Load.
-        Dim Cliop1 As Object = If(TypeOf Cliop Is Byte(), ENCliop.GetString(Cliop), CLng(Cliop))
-        Me.TextBox51.Text = Cliop1
+        Dim Cliop As Object = If(TypeOf serializedCliop Is Byte(), ENCliop.GetString(serializedCliop), CLng(serializedCliop))
+        Me.TextBox51.Text = Cliop
     End Sub
 End Class
